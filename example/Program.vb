@@ -15,7 +15,7 @@ Module Program
         Dim fecha As Date = #2026-12-01#
         Dim ids() As Global.System.Guid = New Global.System.Guid() {Global.System.Guid.NewGuid, Global.System.Guid.NewGuid, Global.System.Guid.NewGuid}
         For cuota As Byte = 1 To 3
-            cuotas.AddClientesCuentasCorrienteRow(ids((cuota - 1)), ventaId, clienteId, cuota, fecha, fecha.AddMonths(cuota), fecha, 1500.0!, 0.0!, fecha, "Cuota " & cuota & " de 3", fecha, 1, operadorId, fecha, 1, operadorId)
+            cuotas.AddClientesCuentasCorrienteRow(ids(cuota - 1), ventaId, clienteId, cuota, fecha, fecha.AddMonths(cuota), fecha, 1500.0!, 0.0!, fecha, "Cuota " & cuota & " de 3", fecha, 1, operadorId, fecha, 1, operadorId)
         Next
 
         Dim pagada As ClientesCuentasCorrienteDataSet.ClientesCuentasCorrienteRow = cuotas.FindById(ids(0))

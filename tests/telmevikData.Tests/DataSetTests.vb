@@ -7,7 +7,7 @@ Public Class DataSetTests
     End Function
 
     <Fact>
-    Public Sub Job1_NewDataSetHasTypedTableAndItsRules()
+    Public Sub NewDataSetHasTypedTableAndItsRules()
         Dim ds As New ClientesCuentasCorrienteDataSet()
         Dim table = ds.ClientesCuentasCorriente
         Assert.Same(ds.Tables("ClientesCuentasCorriente"), table)
@@ -37,7 +37,7 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub Job2_AddPutsEachValueInItsColumn()
+    Public Sub AddPutsEachValueInItsColumn()
         Dim ds As New ClientesCuentasCorrienteDataSet()
         Dim ids = Enumerable.Range(0, 5).Select(Function(i) Guid.NewGuid).ToArray
         Dim row = ds.ClientesCuentasCorriente.AddClientesCuentasCorrienteRow(ids(0), ids(1), ids(2), 3, #2026-01-01#, #2026-02-02#, #2026-03-03#, 1500.5F, 500.25F, #2026-04-04#, "obs", #2026-05-05#, 11, ids(3), #2026-06-06#, 12, ids(4))
@@ -62,7 +62,7 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub Job3_FindAndListTypedRows()
+    Public Sub FindAndListTypedRows()
         Dim ds As New ClientesCuentasCorrienteDataSet()
         Dim rows = {AddCuota(ds, 1), AddCuota(ds, 2), AddCuota(ds, 3)}
         Assert.Same(rows(1), ds.ClientesCuentasCorriente.FindById(rows(1).Id))
@@ -77,7 +77,7 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub Job4_TypedPropertiesAndNullsOfEachOptionalColumn()
+    Public Sub TypedPropertiesAndNullsOfEachOptionalColumn()
         Dim ds As New ClientesCuentasCorrienteDataSet()
         Dim row = AddCuota(ds, 1)
         row.Pagado = 1000.5F
@@ -102,7 +102,7 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub Job5_RemoveTakesTheRowOut()
+    Public Sub RemoveTakesTheRowOut()
         Dim ds As New ClientesCuentasCorrienteDataSet()
         Dim first = AddCuota(ds, 1)
         Dim second = AddCuota(ds, 2)
@@ -115,7 +115,7 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub Job6_TypedRowEventsCarryRowAndAction()
+    Public Sub TypedRowEventsCarryRowAndAction()
         Dim ds As New ClientesCuentasCorrienteDataSet()
         Dim table = ds.ClientesCuentasCorriente
         Dim seen As New List(Of String)
@@ -139,7 +139,7 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub Job7_CloneCopyAndSchemaChanged()
+    Public Sub CloneCopyAndSchemaChanged()
         Dim ds As New ClientesCuentasCorrienteDataSet()
         Dim row = AddCuota(ds, 1)
 
@@ -172,7 +172,7 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub Job8_XmlRoundTripsAndSchemaExport()
+    Public Sub XmlRoundTripsAndSchemaExport()
         Dim ds As New ClientesCuentasCorrienteDataSet()
         AddCuota(ds, 1)
         AddCuota(ds, 2).SetObservacionesNull()
@@ -212,7 +212,7 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
-    Public Sub Job9_BinaryFormatterRoundTrips()
+    Public Sub BinaryFormatterRoundTrips()
         For Each mode In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
             Dim ds As New ClientesCuentasCorrienteDataSet()
             ds.SchemaSerializationMode = mode
